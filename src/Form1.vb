@@ -17,7 +17,7 @@ Public Class Form1
         ' This path is repeated in every button handler and in Form1_FormClosing. All of them must
         ' change together, or the closing handler will delete a different file from the one the
         ' buttons write.
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         ' The file must be written before the call below, because Windows reads the image from
         ' this path. Save re-encodes the button's image as JPEG and overwrites whatever an earlier
         ' click left there.
@@ -31,7 +31,7 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button2.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -39,7 +39,7 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button3.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -47,7 +47,7 @@ Public Class Form1
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button4.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -55,7 +55,7 @@ Public Class Form1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button5.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -63,7 +63,7 @@ Public Class Form1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button6.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -71,7 +71,7 @@ Public Class Form1
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button7.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -79,7 +79,7 @@ Public Class Form1
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button8.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -87,7 +87,7 @@ Public Class Form1
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button9.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -95,7 +95,7 @@ Public Class Form1
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button10.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -103,7 +103,7 @@ Public Class Form1
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button11.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -111,7 +111,7 @@ Public Class Form1
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button12.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -119,7 +119,7 @@ Public Class Form1
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button13.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -127,7 +127,7 @@ Public Class Form1
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button14.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -135,7 +135,7 @@ Public Class Form1
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button15.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -143,7 +143,7 @@ Public Class Form1
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button16.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -151,7 +151,7 @@ Public Class Form1
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button17.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -159,7 +159,7 @@ Public Class Form1
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button18.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -167,7 +167,7 @@ Public Class Form1
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button19.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -175,7 +175,7 @@ Public Class Form1
 
     Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
 
-        copy_path = ("C:\0255265354.jpg")
+        copy_path = (System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         Me.Button20.BackgroundImage.Save(copy_path, System.Drawing.Imaging.ImageFormat.Jpeg)
         SystemParametersInfo(20, 0, copy_path, 3)
 
@@ -189,8 +189,8 @@ Public Class Form1
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' The check covers a session in which no picture was clicked, since DeleteFile throws when
         ' the file is missing.
-        If My.Computer.FileSystem.FileExists("C:\0255265354.jpg") Then
-            My.Computer.FileSystem.DeleteFile("C:\0255265354.jpg")
+        If My.Computer.FileSystem.FileExists(System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg")) Then
+            My.Computer.FileSystem.DeleteFile(System.IO.Path.Combine(System.IO.Path.GetTempPath(), "0255265354.jpg"))
         End If
     End Sub
 

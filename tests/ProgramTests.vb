@@ -2,7 +2,7 @@
 
 Public Class ProgramTests
 
-    Const CopyPath As String = "C:\0255265354.jpg"
+    Shared ReadOnly CopyPath As String = Path.Combine(Path.GetTempPath(), "0255265354.jpg")
     Const Wallpaper As String = "wallpaper.jpg"
 
     ''' <summary>
